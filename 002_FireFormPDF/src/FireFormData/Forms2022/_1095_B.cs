@@ -2,12 +2,209 @@ using FireFormCode;
 using FireFormInterfaces;
 using FireFormInterfaces.Forms2022;
 using System;
+using System.Collections.Generic;
+using FireFormValidations;
 
 namespace FireFormData.Forms2022
 {
     public partial class _1095_B : I_1095_B, IId, IFormValidation, IFireFormPayer, IFireFormRecipient
     {
+        // Line 1.
+
+        public string Covered_FirstName1_
+        {
+            get => _Covered_FirstName1_?.Truncate(40);
+            set => _Covered_FirstName1_ = value?.Truncate(40);
+        }
+
+        public string Covered_MiddleInitial1_
+        {
+            get => _Covered_MiddleInitial1_?.Truncate(40);
+            set => _Covered_MiddleInitial1_ = value?.Truncate(40);
+        }
+
+        public string Covered_LastName1_
+        {
+            get => _Covered_LastName1_?.Truncate(40);
+            set => _Covered_LastName1_ = value?.Truncate(40);
+        }
+
+        public string Covered_SSN_TIN1_
+        {
+            get => _Covered_SSN_TIN1_?.Truncate(11);
+            set => _Covered_SSN_TIN1_ = value?.Truncate(11);
+        }
+
+        public DateTime? Covered_DOB1_ { get; set; }
+        public bool? Covered_all_12_months1_ { get; set; }
+        public bool? Jan1_ { get; set; }
+        public bool? Feb1_ { get; set; }
+        public bool? Mar1_ { get; set; }
+        public bool? Apr1_ { get; set; }
+        public bool? May1_ { get; set; }
+        public bool? Jun1_ { get; set; }
+        public bool? Jul1_ { get; set; }
+        public bool? Aug1_ { get; set; }
+        public bool? Sep1_ { get; set; }
+        public bool? Oct1_ { get; set; }
+        public bool? Nov1_ { get; set; }
+        public bool? Dec1_ { get; set; }
+
+        // Line 2.
+
+        public string Covered_FirstName2_
+        {
+            get => _Covered_FirstName2_?.Truncate(40);
+            set => _Covered_FirstName2_ = value?.Truncate(40);
+        }
+
+        public string Covered_MiddleInitial2_
+        {
+            get => _Covered_MiddleInitial2_?.Truncate(40);
+            set => _Covered_MiddleInitial2_ = value?.Truncate(40);
+        }
+
+        public string Covered_LastName2_
+        {
+            get => _Covered_LastName2_?.Truncate(40);
+            set => _Covered_LastName2_ = value?.Truncate(40);
+        }
+
+        public string Covered_SSN_TIN2_
+        {
+            get => _Covered_SSN_TIN2_?.Truncate(11);
+            set => _Covered_SSN_TIN2_ = value?.Truncate(11);
+        }
+
+        public DateTime? Covered_DOB2_ { get; set; }
+        public bool? Covered_all_12_months2_ { get; set; }
+        public bool? Jan2_ { get; set; }
+        public bool? Feb2_ { get; set; }
+        public bool? Mar2_ { get; set; }
+        public bool? Apr2_ { get; set; }
+        public bool? May2_ { get; set; }
+        public bool? Jun2_ { get; set; }
+        public bool? Jul2_ { get; set; }
+        public bool? Aug2_ { get; set; }
+        public bool? Sep2_ { get; set; }
+        public bool? Oct2_ { get; set; }
+        public bool? Nov2_ { get; set; }
+        public bool? Dec2_ { get; set; }
+
+        // Line 3.
+
+        public string Covered_FirstName3_
+        {
+            get => _Covered_FirstName3_?.Truncate(40);
+            set => _Covered_FirstName3_ = value?.Truncate(40);
+        }
+
+        public string Covered_MiddleInitial3_
+        {
+            get => _Covered_MiddleInitial3_?.Truncate(40);
+            set => _Covered_MiddleInitial3_ = value?.Truncate(40);
+        }
+
+        public string Covered_LastName3_
+        {
+            get => _Covered_LastName3_?.Truncate(40);
+            set => _Covered_LastName3_ = value?.Truncate(40);
+        }
+
+        public string Covered_SSN_TIN3_
+        {
+            get => _Covered_SSN_TIN3_?.Truncate(11);
+            set => _Covered_SSN_TIN3_ = value?.Truncate(11);
+        }
+
+        public DateTime? Covered_DOB3_ { get; set; }
+        public bool? Covered_all_12_months3_ { get; set; }
+        public bool? Jan3_ { get; set; }
+        public bool? Feb3_ { get; set; }
+        public bool? Mar3_ { get; set; }
+        public bool? Apr3_ { get; set; }
+        public bool? May3_ { get; set; }
+        public bool? Jun3_ { get; set; }
+        public bool? Jul3_ { get; set; }
+        public bool? Aug3_ { get; set; }
+        public bool? Sep3_ { get; set; }
+        public bool? Oct3_ { get; set; }
+        public bool? Nov3_ { get; set; }
+        public bool? Dec3_ { get; set; }
+
+        // Line 4.
+
+        public string Covered_FirstName4_
+        {
+            get => _Covered_FirstName4_?.Truncate(40);
+            set => _Covered_FirstName4_ = value?.Truncate(40);
+        }
+
+        public string Covered_MiddleInitial4_
+        {
+            get => _Covered_MiddleInitial4_?.Truncate(40);
+            set => _Covered_MiddleInitial4_ = value?.Truncate(40);
+        }
+
+        public string Covered_LastName4_
+        {
+            get => _Covered_LastName4_?.Truncate(40);
+            set => _Covered_LastName4_ = value?.Truncate(40);
+        }
+
+        public string Covered_SSN_TIN4_
+        {
+            get => _Covered_SSN_TIN4_?.Truncate(11);
+            set => _Covered_SSN_TIN4_ = value?.Truncate(11);
+        }
+
+        public DateTime? Covered_DOB4_ { get; set; }
+        public bool? Covered_all_12_months4_ { get; set; }
+        public bool? Jan4_ { get; set; }
+        public bool? Feb4_ { get; set; }
+        public bool? Mar4_ { get; set; }
+        public bool? Apr4_ { get; set; }
+        public bool? May4_ { get; set; }
+        public bool? Jun4_ { get; set; }
+        public bool? Jul4_ { get; set; }
+        public bool? Aug4_ { get; set; }
+        public bool? Sep4_ { get; set; }
+        public bool? Oct4_ { get; set; }
+        public bool? Nov4_ { get; set; }
+        public bool? Dec4_ { get; set; }
+
         // Line 5
+
+        public string Covered_FirstName5_
+        {
+            get => _Covered_FirstName5_?.Truncate(40);
+            set => _Covered_FirstName5_ = value?.Truncate(40);
+        }
+
+        public string Covered_MiddleInitial5_
+        {
+            get => _Covered_MiddleInitial5_?.Truncate(40);
+            set => _Covered_MiddleInitial5_ = value?.Truncate(40);
+        }
+
+        public string Covered_LastName5_
+        {
+            get => _Covered_LastName5_?.Truncate(40);
+            set => _Covered_LastName5_ = value?.Truncate(40);
+        }
+
+        public string Covered_SSN_TIN5_
+        {
+            get => _Covered_SSN_TIN5_?.Truncate(11);
+            set => _Covered_SSN_TIN5_ = value?.Truncate(11);
+        }
+
+        public DateTime? Covered_DOB5_ { get; set; }
+        public bool? Covered_all_12_months5_ { get; set; }
+        public bool? Jan5_ { get; set; }
+        public bool? Feb5_ { get; set; }
+        public bool? Mar5_ { get; set; }
+        public bool? Apr5_ { get; set; }
 
         public bool? Row5MayCovered { get; set; }
         public bool? Row5JuneCovered { get; set; }
@@ -564,6 +761,135 @@ namespace FireFormData.Forms2022
             // Row 17 uses the same 40-character first-name limit, applied on both read and write.
             get => _Covered_FirstName17_?.Truncate(40);
             set => _Covered_FirstName17_ = value?.Truncate(40);
+        }
+
+        public string Covered_MiddleInitial17_
+        {
+            get => _Covered_MiddleInitial17_?.Truncate(40);
+            set => _Covered_MiddleInitial17_ = value?.Truncate(40);
+        }
+
+        public string Covered_LastName17_
+        {
+            get => _Covered_LastName17_?.Truncate(40);
+            set => _Covered_LastName17_ = value?.Truncate(40);
+        }
+
+        public string Covered_SSN_TIN17_
+        {
+            get => _Covered_SSN_TIN17_?.Truncate(11);
+            set => _Covered_SSN_TIN17_ = value?.Truncate(11);
+        }
+
+        public DateTime? Covered_DOB17_ { get; set; }
+        public bool? Covered_all_12_months17_ { get; set; }
+        public bool? Jan17_ { get; set; }
+        public bool? Feb17_ { get; set; }
+        public bool? Mar17_ { get; set; }
+        public bool? Apr17_ { get; set; }
+        public bool? May17_ { get; set; }
+        public bool? Jun17_ { get; set; }
+        public bool? Jul17_ { get; set; }
+        public bool? Aug17_ { get; set; }
+        public bool? Sep17_ { get; set; }
+        public bool? Oct17_ { get; set; }
+        public bool? Nov17_ { get; set; }
+        public bool? Dec17_ { get; set; }
+
+        // Line 18.
+
+        public string Covered_FirstName18_
+        {
+            get => _Covered_FirstName18_?.Truncate(40);
+            set => _Covered_FirstName18_ = value?.Truncate(40);
+        }
+
+        public string Covered_MiddleInitial18_
+        {
+            get => _Covered_MiddleInitial18_?.Truncate(40);
+            set => _Covered_MiddleInitial18_ = value?.Truncate(40);
+        }
+
+        public string Covered_LastName18_
+        {
+            get => _Covered_LastName18_?.Truncate(40);
+            set => _Covered_LastName18_ = value?.Truncate(40);
+        }
+
+        public string Covered_SSN_TIN18_
+        {
+            get => _Covered_SSN_TIN18_?.Truncate(11);
+            set => _Covered_SSN_TIN18_ = value?.Truncate(11);
+        }
+
+        public DateTime? Covered_DOB18_ { get; set; }
+        public bool? Covered_all_12_months18_ { get; set; }
+        public bool? Jan18_ { get; set; }
+        public bool? Feb18_ { get; set; }
+        public bool? Mar18_ { get; set; }
+        public bool? Apr18_ { get; set; }
+        public bool? May18_ { get; set; }
+        public bool? Jun18_ { get; set; }
+        public bool? Jul18_ { get; set; }
+        public bool? Aug18_ { get; set; }
+        public bool? Sep18_ { get; set; }
+        public bool? Oct18_ { get; set; }
+        public bool? Nov18_ { get; set; }
+        public bool? Dec18_ { get; set; }
+
+        // Part I.
+
+        public string SSN_TIN_ { get; set; }
+        public DateTime? Date_of_birth_ { get; set; }
+        public string Origin_health_cover_ { get; set; }
+
+        // Part II.
+
+        public string Employer_Name_ { get; set; }
+        public string Employer_ID_EIN_ { get; set; }
+        public string Employer_Address_ { get; set; }
+        public string Employer_Address_2_ { get; set; }
+        public string Employer_City_town_ { get; set; }
+        public string Employer_State_province_ { get; set; }
+        public string Employer_Country_code_ { get; set; }
+        public string Employer_ZIP_code_ { get; set; }
+
+        private string _Covered_FirstName1_, _Covered_MiddleInitial1_, _Covered_LastName1_, _Covered_SSN_TIN1_;
+        private string _Covered_FirstName2_, _Covered_MiddleInitial2_, _Covered_LastName2_, _Covered_SSN_TIN2_;
+        private string _Covered_FirstName3_, _Covered_MiddleInitial3_, _Covered_LastName3_, _Covered_SSN_TIN3_;
+        private string _Covered_FirstName4_, _Covered_MiddleInitial4_, _Covered_LastName4_, _Covered_SSN_TIN4_;
+        private string _Covered_FirstName5_, _Covered_MiddleInitial5_, _Covered_LastName5_, _Covered_SSN_TIN5_;
+        private string _Covered_FirstName6_, _Covered_MiddleInitial6_, _Covered_LastName6_, _Covered_SSN_TIN6_;
+        private string _Covered_FirstName7_, _Covered_MiddleInitial7_, _Covered_LastName7_, _Covered_SSN_TIN7_;
+        private string _Covered_FirstName8_, _Covered_MiddleInitial8_, _Covered_LastName8_, _Covered_SSN_TIN8_;
+        private string _Covered_FirstName9_, _Covered_MiddleInitial9_, _Covered_LastName9_, _Covered_SSN_TIN9_;
+        private string _Covered_FirstName10_, _Covered_MiddleInitial10_, _Covered_LastName10_, _Covered_SSN_TIN10_;
+        private string _Covered_FirstName11_, _Covered_MiddleInitial11_, _Covered_LastName11_, _Covered_SSN_TIN11_;
+        private string _Covered_FirstName12_, _Covered_MiddleInitial12_, _Covered_LastName12_, _Covered_SSN_TIN12_;
+        private string _Covered_FirstName13_, _Covered_MiddleInitial13_, _Covered_LastName13_, _Covered_SSN_TIN13_;
+        private string _Covered_FirstName14_, _Covered_MiddleInitial14_, _Covered_LastName14_, _Covered_SSN_TIN14_;
+        private string _Covered_FirstName15_, _Covered_MiddleInitial15_, _Covered_LastName15_, _Covered_SSN_TIN15_;
+        private string _Covered_FirstName16_, _Covered_MiddleInitial16_, _Covered_LastName16_, _Covered_SSN_TIN16_;
+        private string _Covered_FirstName17_, _Covered_MiddleInitial17_, _Covered_LastName17_, _Covered_SSN_TIN17_;
+        private string _Covered_FirstName18_, _Covered_MiddleInitial18_, _Covered_LastName18_, _Covered_SSN_TIN18_;
+
+        /// <summary>Runs the rules of FormValidation and returns the errors they raised.</summary>
+        public List<ValidationError> Validate() => ValidatorExtensions.Collect(FormValidation);
+
+        /// <summary>
+        /// One FieldData per property, named after it with "#" for the slot number; dates are
+        /// written as MM/dd/yyyy.
+        /// </summary>
+        public List<DataCore.FieldData> ToFieldData()
+        {
+            var data = new List<DataCore.FieldData>();
+            foreach (var property in GetType().GetProperties())
+            {
+                object value = property.GetValue(this);
+                if (value is DateTime date) value = date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture);
+                data.Add(new DataCore.FieldData { Name = property.Name + "#", Value = value });
+            }
+            return data;
         }
     }
 }

@@ -1,0 +1,23 @@
+// Stand-in for the printer, which is a device: it takes each print job as a PDF file and keeps it
+// in the folder named by the FIREFORM_PRINTER_DIR environment variable (by default the folder
+// "fireform-printer" in the temp folder), where the printed pages can be looked at.
+using System;
+using System.IO;
+
+namespace Printing
+{
+    public static class Printer
+    {
+        public const string FolderVariable = "FIREFORM_PRINTER_DIR";
+
+        /// <summary>Takes the job file over and returns where it was stored.</summary>
+        public static string Print(string pdfFile)
+        {
+            var folder = Environment.GetEnvironmentVariable(FolderVariable) ?? Path.Combine(Path.GetTempPath(), "fireform-printer");
+            Directory.CreateDirectory(folder);
+            var stored = Path.Combine(folder, $"job-{DateTime.Now:yyyyMMdd-HHmmss-fffffff}.pdf");
+            File.Move(pdfFile, stored);
+            return stored;
+        }
+    }
+}
