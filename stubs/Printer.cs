@@ -10,14 +10,12 @@ namespace Printing
     {
         public const string FolderVariable = "FIREFORM_PRINTER_DIR";
 
-        /// <summary>Takes the job file over and returns where it was stored.</summary>
-        public static string Print(string pdfFile)
+        /// <summary>Takes the job file over into the folder.</summary>
+        public static void Print(string pdfFile)
         {
             var folder = Environment.GetEnvironmentVariable(FolderVariable) ?? Path.Combine(Path.GetTempPath(), "fireform-printer");
             Directory.CreateDirectory(folder);
-            var stored = Path.Combine(folder, $"job-{DateTime.Now:yyyyMMdd-HHmmss-fffffff}.pdf");
-            File.Move(pdfFile, stored);
-            return stored;
+            File.Move(pdfFile, Path.Combine(folder, $"job-{DateTime.Now:yyyyMMdd-HHmmss-fffffff}.pdf"));
         }
     }
 }

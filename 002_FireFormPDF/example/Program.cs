@@ -32,7 +32,7 @@ foreach (IFormValidation form in new IFormValidation[] { valid, withErrors })
 }
 
 var forms = new List<object> { valid, withErrors };
-var parameters = new PrintParameters { IsDraft = true };
+var parameters = new PrintParameters();
 IPrint[] layouts = { new Print_1095BIRS_2022_FrVwng(), new Print_1095BIRS_2022_OUTPUT_Lndscp(), new Print_1095BIRS_2022_OUTPUT_Prtrt_Prt4(), new Print_1095BIRS_2022_Prtrt_Bckr() };
 foreach (var layout in layouts)
 {
