@@ -10,12 +10,14 @@ namespace Printing
     {
         public const string FolderVariable = "FIREFORM_PRINTER_DIR";
 
+        /// <summary>The folder where the printed jobs are kept.</summary>
+        public static string Folder => Environment.GetEnvironmentVariable(FolderVariable) ?? Path.Combine(Path.GetTempPath(), "fireform-printer");
+
         /// <summary>Takes the job file over into the folder.</summary>
         public static void Print(string pdfFile)
         {
-            var folder = Environment.GetEnvironmentVariable(FolderVariable) ?? Path.Combine(Path.GetTempPath(), "fireform-printer");
-            Directory.CreateDirectory(folder);
-            File.Move(pdfFile, Path.Combine(folder, $"job-{DateTime.Now:yyyyMMdd-HHmmss-fffffff}.pdf"));
+            Directory.CreateDirectory(Folder);
+            File.Move(pdfFile, Path.Combine(Folder, $"job-{DateTime.Now:yyyyMMdd-HHmmss-fffffff}.pdf"));
         }
     }
 }

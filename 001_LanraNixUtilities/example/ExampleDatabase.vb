@@ -8,12 +8,20 @@ Public Module ExampleDatabase
         End Using
     End Sub
 
-    Public Function Scalar(conn As SqliteConnection, sql As String) As Object
+    ' Runs a query and returns its first value; the values are bound in order as $p0, $p1, ...
+    Public Function Scalar(conn As SqliteConnection, sql As String, ParamArray values As Object()) As Object
         Using cmd = conn.CreateCommand()
             cmd.CommandText = sql
+            AddParameters(cmd, values)
             Return cmd.ExecuteScalar()
         End Using
     End Function
+
+    Private Sub AddParameters(cmd As SqliteCommand, values As Object())
+        For i = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("$p" & i, values(i))
+        Next
+    End Sub
 
     Public Sub CreateTables(conn As SqliteConnection)
         Execute(conn, "CREATE TABLE SoftwareProductKey (Id INTEGER PRIMARY KEY AUTOINCREMENT, CodeNumber, PartnerName, PartnerSite, SoftwareTitle);
@@ -33,9 +41,7 @@ Public Module ExampleDatabase
         Using cmd = conn.CreateCommand()
             Dim names = Enumerable.Range(0, values.Length).Select(Function(i) "$p" & i).ToArray()
             cmd.CommandText = $"INSERT INTO {table} ({columns}) VALUES ({String.Join(", ", names)});"
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue(names(i), values(i))
-            Next
+            AddParameters(cmd, values)
             cmd.ExecuteNonQuery()
         End Using
     End Sub

@@ -14,13 +14,7 @@ Public Class QueryBuilderTests
     End Sub
 
     Private Function Count(sql As String, ParamArray values As Object()) As Long
-        Using cmd = conn.CreateCommand()
-            cmd.CommandText = sql
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("$p" & i, values(i))
-            Next
-            Return CLng(cmd.ExecuteScalar())
-        End Using
+        Return CLng(Scalar(conn, sql, values))
     End Function
 
     <Fact>

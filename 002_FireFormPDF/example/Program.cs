@@ -44,4 +44,4 @@ foreach (var layout in layouts)
 }
 
 new Print_1095BIRS_2022_OUTPUT_Prtrt_Prt4().Print(forms, new PrintParameters { PrePrintedOffset = new XPoint(10, 20) });
-Console.WriteLine("Printed to " + (Environment.GetEnvironmentVariable(Printing.Printer.FolderVariable) ?? Path.Combine(Path.GetTempPath(), "fireform-printer")));
+Console.WriteLine("Printed to " + Printing.Printer.Folder);
