@@ -139,12 +139,13 @@ Partial Public Class QueryBuilder
 
     ''' <summary>
     ''' Rewrites PartnerWebsite on Preparer rows that hold one old site value to a new one, inside a
-    ''' single transaction. Rows holding any other PartnerWebsite value are not touched.
+    ''' single transaction, and clears ErrorLink on those rows first. Rows holding any other
+    ''' PartnerWebsite value are not touched.
     ''' </summary>
     Public Shared Function UpdateEfile4Biz() As String
         Return $"BEGIN TRANSACTION;
-                UPDATE Preparer SET PartnerWebsite = 'store-e.example' WHERE PartnerWebsite = 'store-k.portal.example';
                 UPDATE Preparer SET ErrorLink = '' WHERE PartnerWebsite = 'store-k.portal.example';
+                UPDATE Preparer SET PartnerWebsite = 'store-e.example' WHERE PartnerWebsite = 'store-k.portal.example';
                 COMMIT;"
     End Function
 

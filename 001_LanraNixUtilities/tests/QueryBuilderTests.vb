@@ -59,12 +59,12 @@ Public Class QueryBuilderTests
     End Sub
 
     <Fact>
-    Public Sub UpdateEfile4Biz_MovesOnlyTheOldWebsite()
-        Insert(conn, "Preparer", "ProductKey, PartnerWebsite", "K1", "store-k.portal.example")
-        Insert(conn, "Preparer", "ProductKey, PartnerWebsite", "K2", "other.example")
+    Public Sub UpdateEfile4Biz_MovesOnlyTheOldWebsite_AndClearsItsErrorLink()
+        Insert(conn, "Preparer", "ProductKey, PartnerWebsite, ErrorLink", "K1", "store-k.portal.example", "err.example")
+        Insert(conn, "Preparer", "ProductKey, PartnerWebsite, ErrorLink", "K2", "other.example", "err.example")
         Execute(conn, QueryBuilder.UpdateEfile4Biz())
-        Assert.Equal(1L, Count("SELECT COUNT(*) FROM Preparer WHERE ProductKey = $p0 AND PartnerWebsite = $p1;", "K1", "store-e.example"))
-        Assert.Equal(1L, Count("SELECT COUNT(*) FROM Preparer WHERE ProductKey = $p0 AND PartnerWebsite = $p1;", "K2", "other.example"))
+        Assert.Equal(1L, Count("SELECT COUNT(*) FROM Preparer WHERE ProductKey = $p0 AND PartnerWebsite = $p1 AND ErrorLink = $p2;", "K1", "store-e.example", ""))
+        Assert.Equal(1L, Count("SELECT COUNT(*) FROM Preparer WHERE ProductKey = $p0 AND PartnerWebsite = $p1 AND ErrorLink = $p2;", "K2", "other.example", "err.example"))
     End Sub
 
     <Fact>

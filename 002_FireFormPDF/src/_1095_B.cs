@@ -5,12 +5,12 @@ public partial class _1095_B:I_1095_B
 /// FormValidation runs every rule in turn. Each ValidateTrue condition is true when the form is in
 /// error, and the names after the message are the fields the error is attached to. The rules are
 /// independent, so their order does not change which errors are raised. This first rule looks only
-/// at row 1: it fires when row 1 has no name, SSN/TIN or DOB, unless row 1 has both the
-/// all-12-months box and at least one month box ticked. Rows 2 to 18 are never read here.
+/// at row 1: it fires when row 1 has no name, SSN/TIN or DOB and neither the all-12-months box nor
+/// any month box is ticked. Rows 2 to 18 are never read here.
 /// </summary>
 void FormValidation(){ValidateTrue(
 //At least one Covered individual required
-Covered_FirstName1_.IsEmpty()&&Covered_MiddleInitial1_.IsEmpty()&&Covered_LastName1_.IsEmpty()&&Covered_SSN_TIN1_.IsEmpty()&&Covered_DOB1_.IsEmpty()&&(!Covered_all_12_months1_.IsTrue()||(!Jan1_.IsTrue()&&!Feb1_.IsTrue()&&!Mar1_.IsTrue()&&!Apr1_.IsTrue()&&!May1_.IsTrue()&&!Jun1_.IsTrue()&&!Jul1_.IsTrue()&&!Aug1_.IsTrue()&&!Sep1_.IsTrue()&&!Oct1_.IsTrue()&&!Nov1_.IsTrue()&&!Dec1_.IsTrue())),"At least one covered individual in Part IV (Line 23) is required.",nameof(Covered_FirstName1_),nameof(Covered_MiddleInitial1_),nameof(Covered_LastName1_),nameof(Covered_SSN_TIN1_),nameof(Covered_DOB1_),nameof(Covered_all_12_months1_),nameof(Jan1_),nameof(Feb1_),nameof(Mar1_),nameof(Apr1_),nameof(May1_),nameof(Jun1_),nameof(Jul1_),nameof(Aug1_),nameof(Sep1_),nameof(Oct1_),nameof(Nov1_),nameof(Dec1_));//End validation
+Covered_FirstName1_.IsEmpty()&&Covered_MiddleInitial1_.IsEmpty()&&Covered_LastName1_.IsEmpty()&&Covered_SSN_TIN1_.IsEmpty()&&Covered_DOB1_.IsEmpty()&&(!Covered_all_12_months1_.IsTrue()&&(!Jan1_.IsTrue()&&!Feb1_.IsTrue()&&!Mar1_.IsTrue()&&!Apr1_.IsTrue()&&!May1_.IsTrue()&&!Jun1_.IsTrue()&&!Jul1_.IsTrue()&&!Aug1_.IsTrue()&&!Sep1_.IsTrue()&&!Oct1_.IsTrue()&&!Nov1_.IsTrue()&&!Dec1_.IsTrue())),"At least one covered individual in Part IV (Line 23) is required.",nameof(Covered_FirstName1_),nameof(Covered_MiddleInitial1_),nameof(Covered_LastName1_),nameof(Covered_SSN_TIN1_),nameof(Covered_DOB1_),nameof(Covered_all_12_months1_),nameof(Jan1_),nameof(Feb1_),nameof(Mar1_),nameof(Apr1_),nameof(May1_),nameof(Jun1_),nameof(Jul1_),nameof(Aug1_),nameof(Sep1_),nameof(Oct1_),nameof(Nov1_),nameof(Dec1_));//End validation
 // With code E, filling any one of the eight employer fields raises this error. ZIP sits in its own
 // clause, but the effect is the same as for the other seven. Other codes never reach this rule.
 ValidateTrue(//This must be blank
