@@ -40,8 +40,7 @@ namespace FireFormPDF.Forms2022
 			// Matching uses IsAssignableFrom, so any type implementing I_1095_B is kept, and input
 			// order is preserved.
 			Type t = typeof(I_1095_B);
-			var forms = objects.Where(q => t.IsAssignableFrom(q.GetType())).Select(q=>(I_1095_B)q).ToList();
-			return forms;
+			return objects.Where(q => t.IsAssignableFrom(q.GetType())).Select(q=>(I_1095_B)q).ToList();
 		}
 
 		// --------------------------------------------------
@@ -56,8 +55,7 @@ namespace FireFormPDF.Forms2022
 			List<List<DataCore.FieldData>> fd = new List<List<DataCore.FieldData>>();
 			foreach(var form in formsList)
             {
-				_1095_B form2 = form as FireFormData.Forms2022._1095_B;
-				fd.Add(form2.ToFieldData());
+				fd.Add((form as _1095_B).ToFieldData());
 			}
 
 			// Renumbers field names per slot, then groups them into one field list per page.
@@ -95,8 +93,7 @@ namespace FireFormPDF.Forms2022
 			List<List<DataCore.FieldData>> fd=new List<List<DataCore.FieldData>>();
 			foreach (var form in formsList)
 			{
-				_1095_B form2 = form as FireFormData.Forms2022._1095_B;
-				fd.Add(form2.ToFieldData());
+				fd.Add((form as _1095_B).ToFieldData());
 			}
 
 
